@@ -42,6 +42,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ChangeCopiesTheChosenReleaseOverTheClientAndCloses()
+        File.WriteAllText(Client, "old")
+        File.WriteAllText(Path.Combine(Folder, "mc1.1_02.jar"), "1.1_02")
+        File.WriteAllText(Path.Combine(Folder, "mc1.3.1.f.jar"), "1.3.1")
+        Dim form = Shown()
+        Find(Of RadioButton)(form, "RB1_1_02").Checked = True
+        Find(Of Button)(form, "Bchange").PerformClick()
+        Assert.True(form.IsDisposed)
+        Assert.Equal("1.1_02", File.ReadAllText(Client))
+        ' With no client file there yet, the default choice is copied all the same.
+        File.Delete(Client)
+        Find(Of Button)(Shown(), "Bchange").PerformClick()
+        Assert.Equal("1.3.1", File.ReadAllText(Client))
+    End Sub
+
+    <Fact>
     Public Sub UpdateDeletesTheVersionMarkersOnlyAndCloses()
         File.WriteAllText(Path.Combine(Bin, "version"), "1")
         File.WriteAllText(Path.Combine(Bin, "md5s"), "2")
