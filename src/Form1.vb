@@ -5,66 +5,76 @@ Public Class Form1
     ''' button is checked, then closes the form.
     ''' </summary>
     Private Sub Bchange_Click(sender As Object, e As EventArgs) Handles Bchange.Click
-        ' The old file is deleted first so the copy below never hits an existing target. If the
-        ' copy then fails or is cancelled, the profile is left with no client file at all.
+        ' The old file is moved aside first so the copy below never hits an existing target. If the
+        ' copy then fails or is cancelled, it is moved back below.
         If My.Computer.FileSystem.FileExists(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar") Then
-            My.Computer.FileSystem.DeleteFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar")
+            My.Computer.FileSystem.MoveFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar.old", True)
         End If
         ' All radio buttons share FlowLayoutPanel1, so at most one is checked, and RB1_3_1_F
         ' starts checked. Each branch names its own bundled file, and the file names do not follow
         ' the control names exactly: RB1_1_02 maps to mc1.1_02.jar, but RB1_6_2 maps to
         ' mc1.6.2.jar. Adding a release needs both a new radio button and a new branch here.
-        If RB1_1_02.Checked = True Then
-            ' The ".\" source is resolved against the current working directory, not the folder
-            ' holding the executable. Starting the tool from elsewhere makes every source path
-            ' miss. AllDialogs shows the shell's progress and error dialogs. With
-            ' UICancelOption.DoNothing, a cancel by the user returns without an exception.
-            My.Computer.FileSystem.CopyFile(".\mc1.1_02.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_2_02.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.2_02.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_3.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.3.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_3_01.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.3_01.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_4.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.4.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_4_01.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.4_01.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_5.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.5.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_5_01.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.5_01.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_6_2.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.6.2.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_6_4.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.6.4.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_6_5.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.6.5.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_6_6.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.6.6.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_7_01.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.7_01.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_7_2.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.7.2.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_7_3.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.7.3.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_8.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.8.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_8_1.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.8.1.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_0_0_F.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.0.0.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_1_F.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.1.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_2_3_F.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.2.3.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_2_4_F.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.2.4.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_2_5_F.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.2.5.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        ElseIf RB1_3_1_F.Checked = True Then
-            My.Computer.FileSystem.CopyFile(".\mc1.3.1.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
-        End If
+        Try
+            If RB1_1_02.Checked = True Then
+                ' The source is read from the folder holding the executable, whatever the working
+                ' directory. AllDialogs shows the shell's progress and error dialogs. With
+                ' UICancelOption.DoNothing, a cancel by the user returns without an exception.
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.1_02.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_2_02.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.2_02.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_3.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.3.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_3_01.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.3_01.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_4.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.4.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_4_01.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.4_01.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_5.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.5.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_5_01.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.5_01.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_6_2.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.6.2.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_6_4.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.6.4.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_6_5.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.6.5.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_6_6.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.6.6.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_7_01.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.7_01.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_7_2.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.7.2.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_7_3.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.7.3.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_8.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.8.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_8_1.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.8.1.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_0_0_F.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.0.0.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_1_F.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.1.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_2_3_F.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.2.3.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_2_4_F.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.2.4.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_2_5_F.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.2.5.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            ElseIf RB1_3_1_F.Checked = True Then
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\mc1.3.1.f.jar", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.UICancelOption.DoNothing)
+            End If
+        Finally
+            ' Without a new client file the old one is moved back, else it is no longer needed.
+            If My.Computer.FileSystem.FileExists(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar.old") Then
+                If My.Computer.FileSystem.FileExists(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar") Then
+                    My.Computer.FileSystem.DeleteFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar.old")
+                Else
+                    My.Computer.FileSystem.MoveFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar.old", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\.minecraft\bin\minecraft.jar")
+                End If
+            End If
+        End Try
         ' The form closes whether or not a copy took place.
         Me.Close()
     End Sub

@@ -17,6 +17,10 @@ Namespace My
                 Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(file)
             End Sub
 
+            Public Sub MoveFile(sourceFileName As String, destinationFileName As String, Optional overwrite As Boolean = False)
+                Microsoft.VisualBasic.FileIO.FileSystem.MoveFile(sourceFileName, destinationFileName, overwrite)
+            End Sub
+
             Public Sub CopyFile(sourceFileName As String, destinationFileName As String, showUI As Microsoft.VisualBasic.FileIO.UIOption, onUserCancel As Microsoft.VisualBasic.FileIO.UICancelOption)
                 Microsoft.VisualBasic.FileIO.FileSystem.CopyFile(sourceFileName, destinationFileName, showUI, onUserCancel)
             End Sub

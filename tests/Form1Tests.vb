@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Each test makes the main window as the program starts it, shows it and presses its controls, with
 ''' the application-data folder (XDG_CONFIG_HOME under Mono) and the working folder pointed at a
-''' temporary folder of its own.
+''' temporary folder of its own. Release jars are placed beside the program, not in the working folder.
 ''' </summary>
 Public Class Form1Tests
     Implements IDisposable
@@ -9,6 +9,7 @@ Public Class Form1Tests
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private ReadOnly Bin As String = Path.Combine(Folder, ".minecraft", "bin")
     Private ReadOnly Client As String = Path.Combine(Bin, "minecraft.jar")
+    Private ReadOnly Program As String = Path.GetDirectoryName(GetType(Form1).Assembly.Location)
 
     Public Sub New()
         Directory.CreateDirectory(Bin)
@@ -19,6 +20,9 @@ Public Class Form1Tests
     Public Sub Dispose() Implements IDisposable.Dispose
         Environment.CurrentDirectory = Path.GetTempPath()
         Directory.Delete(Folder, True)
+        For Each jar In Directory.GetFiles(Program, "mc*.jar")
+            File.Delete(jar)
+        Next
     End Sub
 
     Private Shared Function Shown() As Form1
@@ -44,8 +48,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub ChangeCopiesTheChosenReleaseOverTheClientAndCloses()
         File.WriteAllText(Client, "old")
-        File.WriteAllText(Path.Combine(Folder, "mc1.1_02.jar"), "1.1_02")
-        File.WriteAllText(Path.Combine(Folder, "mc1.3.1.f.jar"), "1.3.1")
+        File.WriteAllText(Path.Combine(Program, "mc1.1_02.jar"), "1.1_02")
+        File.WriteAllText(Path.Combine(Program, "mc1.3.1.f.jar"), "1.3.1")
         Dim form = Shown()
         Find(Of RadioButton)(form, "RB1_1_02").Checked = True
         Find(Of Button)(form, "Bchange").PerformClick()
@@ -55,6 +59,17 @@ Public Class Form1Tests
         File.Delete(Client)
         Find(Of Button)(Shown(), "Bchange").PerformClick()
         Assert.Equal("1.3.1", File.ReadAllText(Client))
+    End Sub
+
+    <Fact>
+    Public Sub ChangeKeepsTheClientWhenTheChosenReleaseIsMissing()
+        File.WriteAllText(Client, "old")
+        Using form = Shown()
+            Find(Of RadioButton)(form, "RB1_2_02").Checked = True
+            Assert.Throws(Of FileNotFoundException)(Sub() Find(Of Button)(form, "Bchange").PerformClick())
+        End Using
+        Assert.Equal({Client}, Directory.GetFiles(Bin))
+        Assert.Equal("old", File.ReadAllText(Client))
     End Sub
 
     <Fact>
@@ -76,7 +91,7 @@ Public Class Form1Tests
     Public Sub AbortClosesAndChangesNoFile()
         File.WriteAllText(Path.Combine(Bin, "version"), "1")
         File.WriteAllText(Client, "old")
-        File.WriteAllText(Path.Combine(Folder, "mc1.3.1.f.jar"), "1.3.1")
+        File.WriteAllText(Path.Combine(Program, "mc1.3.1.f.jar"), "1.3.1")
         Dim form = Shown()
         Find(Of Button)(form, "Babort").PerformClick()
         Assert.True(form.IsDisposed)
