@@ -59,17 +59,13 @@ Public Class Form1Tests
         File.Delete(Client)
         Find(Of Button)(Shown(), "Bchange").PerformClick()
         Assert.Equal("1.3.1", File.ReadAllText(Client))
-    End Sub
-
-    <Fact>
-    Public Sub ChangeKeepsTheClientWhenTheChosenReleaseIsMissing()
-        File.WriteAllText(Client, "old")
-        Using form = Shown()
-            Find(Of RadioButton)(form, "RB1_2_02").Checked = True
-            Assert.Throws(Of FileNotFoundException)(Sub() Find(Of Button)(form, "Bchange").PerformClick())
+        ' With the chosen release missing, the client file is put back as it was.
+        Using missing = Shown()
+            Find(Of RadioButton)(missing, "RB1_2_02").Checked = True
+            Assert.Throws(Of FileNotFoundException)(Sub() Find(Of Button)(missing, "Bchange").PerformClick())
         End Using
         Assert.Equal({Client}, Directory.GetFiles(Bin))
-        Assert.Equal("old", File.ReadAllText(Client))
+        Assert.Equal("1.3.1", File.ReadAllText(Client))
     End Sub
 
     <Fact>
